@@ -356,6 +356,72 @@ Partial Public Class GESTIONE_COMMESSEDataSet
             Me.columnidDip = MyBase.Columns("idDip")
         End Sub
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnidQST_Dip = New Global.System.Data.DataColumn("idQST_Dip", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnidQST_Dip)
+            Me.columnidQST = New Global.System.Data.DataColumn("idQST", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnidQST)
+            Me.columnidDip = New Global.System.Data.DataColumn("idDip", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnidDip)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidQST_Dip}, true))
+            Me.columnidQST_Dip.AutoIncrement = true
+            Me.columnidQST_Dip.AutoIncrementSeed = -1
+            Me.columnidQST_Dip.AutoIncrementStep = -1
+            Me.columnidQST_Dip.AllowDBNull = false
+            Me.columnidQST_Dip.ReadOnly = true
+            Me.columnidQST_Dip.Unique = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New QualSafeDIpRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(QualSafeDIpRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.QualSafeDIpRowChangedEvent) Is Nothing) Then
+                RaiseEvent QualSafeDIpRowChanged(Me, New QualSafeDIpRowChangeEvent(CType(e.Row,QualSafeDIpRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.QualSafeDIpRowChangingEvent) Is Nothing) Then
+                RaiseEvent QualSafeDIpRowChanging(Me, New QualSafeDIpRowChangeEvent(CType(e.Row,QualSafeDIpRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.QualSafeDIpRowDeletedEvent) Is Nothing) Then
+                RaiseEvent QualSafeDIpRowDeleted(Me, New QualSafeDIpRowChangeEvent(CType(e.Row,QualSafeDIpRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.QualSafeDIpRowDeletingEvent) Is Nothing) Then
+                RaiseEvent QualSafeDIpRowDeleting(Me, New QualSafeDIpRowChangeEvent(CType(e.Row,QualSafeDIpRow), e.Action))
+            End If
+        End Sub
+        
     End Class
     
 End Class

@@ -566,4 +566,20 @@ Partial Public Class GESTIONE_COMMESSEDataSet
         
     End Class
     
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class ContattiRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableContatti As ContattiDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableContatti = CType(Me.Table,ContattiDataTable)
+        End Sub
+    End Class
+    
 End Class

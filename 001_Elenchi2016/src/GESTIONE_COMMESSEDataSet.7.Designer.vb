@@ -10,6 +10,366 @@ Partial Public Class GESTIONE_COMMESSEDataSet
     Partial Public Class Commesse_BeltarenDataTable
         Inherits Global.System.Data.TypedTableBase(Of Commesse_BeltarenRow)
         
+        Private columnID_Commessa As Global.System.Data.DataColumn
+        
+        Private columnSigla_Commessa_Beltaren As Global.System.Data.DataColumn
+        
+        Private columnSigla_Commessa_Cliente As Global.System.Data.DataColumn
+        
+        Private columnID_CLiente As Global.System.Data.DataColumn
+        
+        Private columnData_Acquisizione As Global.System.Data.DataColumn
+        
+        Private columnTipo As Global.System.Data.DataColumn
+        
+        Private columnCapo_Commessa As Global.System.Data.DataColumn
+        
+        Private columnCapo_Comm_Aggiunto As Global.System.Data.DataColumn
+        
+        Private columnCapo_Squadra As Global.System.Data.DataColumn
+        
+        Private columnCapo_Squadra_Aggiunto As Global.System.Data.DataColumn
+        
+        Private columnOre_Preventivate As Global.System.Data.DataColumn
+        
+        Private columnimporto_Base_Ordine_Cliente As Global.System.Data.DataColumn
+        
+        Private columnnum_Ordine As Global.System.Data.DataColumn
+        
+        Private columninizio_lavori As Global.System.Data.DataColumn
+        
+        Private columnfine_lavori As Global.System.Data.DataColumn
+        
+        Private columnStrut_Creata As Global.System.Data.DataColumn
+        
+        Private columnAperta As Global.System.Data.DataColumn
+        
+        Private columnSede As Global.System.Data.DataColumn
+        
+        Private columnRiferimento1 As Global.System.Data.DataColumn
+        
+        Private columnQualifica1 As Global.System.Data.DataColumn
+        
+        Private columnRiferimento2 As Global.System.Data.DataColumn
+        
+        Private columnQualifica2 As Global.System.Data.DataColumn
+        
+        Private columnRiferimento3 As Global.System.Data.DataColumn
+        
+        Private columnQualifica3 As Global.System.Data.DataColumn
+        
+        Private columnRiferimento4 As Global.System.Data.DataColumn
+        
+        Private columnQualifica4 As Global.System.Data.DataColumn
+        
+        Private columnAnno As Global.System.Data.DataColumn
+        
+        Private columnCartella_Anno As Global.System.Data.DataColumn
+        
+        Private columnPosizionamento As Global.System.Data.DataColumn
+        
+        Private columnNote As Global.System.Data.DataColumn
+        
+        Private columnPriorità As Global.System.Data.DataColumn
+        
+        Private columnUbicazMag As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Commesse_Beltaren"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ID_CommessaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnID_Commessa
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Sigla_Commessa_BeltarenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSigla_Commessa_Beltaren
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Sigla_Commessa_ClienteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSigla_Commessa_Cliente
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ID_CLienteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnID_CLiente
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Data_AcquisizioneColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnData_Acquisizione
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TipoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTipo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Capo_CommessaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCapo_Commessa
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Capo_Comm_AggiuntoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCapo_Comm_Aggiunto
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Capo_SquadraColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCapo_Squadra
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Capo_Squadra_AggiuntoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCapo_Squadra_Aggiunto
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Ore_PreventivateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOre_Preventivate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property importo_Base_Ordine_ClienteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnimporto_Base_Ordine_Cliente
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property num_OrdineColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnum_Ordine
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property inizio_lavoriColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columninizio_lavori
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property fine_lavoriColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfine_lavori
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Strut_CreataColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStrut_Creata
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ApertaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAperta
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SedeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSede
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Riferimento1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRiferimento1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Qualifica1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQualifica1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Riferimento2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRiferimento2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Qualifica2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQualifica2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Riferimento3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRiferimento3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Qualifica3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQualifica3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Riferimento4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRiferimento4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Qualifica4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQualifica4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property AnnoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnno
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Cartella_AnnoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCartella_Anno
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PosizionamentoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPosizionamento
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NoteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNote
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PrioritàColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPriorità
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UbicazMagColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUbicazMag
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event Commesse_BeltarenRowChanging As Commesse_BeltarenRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event Commesse_BeltarenRowChanged As Commesse_BeltarenRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event Commesse_BeltarenRowDeleting As Commesse_BeltarenRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event Commesse_BeltarenRowDeleted As Commesse_BeltarenRowChangeEventHandler
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overloads Sub AddCommesse_BeltarenRow(ByVal row As Commesse_BeltarenRow)
